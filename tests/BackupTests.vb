@@ -21,7 +21,7 @@ Public Class BackupTests
         form.Show()
     End Sub
 
-    Private Sub Click(ByVal button As String, ByVal d As Dialogs)
+    Private Sub Click(ByVal button As String)
         CType(form.Controls(button), Button).PerformClick()
         form.Close()
     End Sub
@@ -31,7 +31,7 @@ Public Class BackupTests
         Using d As New Dialogs
             d.Answer("Save", bak)
             d.Answer("OK")
-            Click("Button1", d)
+            Click("Button1")
             Assert.Equal("first", File.ReadAllText(bak))
             Assert.StartsWith("'" & bak & "'", d.Shown(1))
         End Using
@@ -42,7 +42,7 @@ Public Class BackupTests
         Using d As New Dialogs
             d.Answer("Cancel")
             d.Answer("OK")
-            Click("Button1", d)
+            Click("Button1")
             Assert.Equal("لم يتم حفظ قاعدة البيانات ", d.Shown(1))
             Assert.Equal(New String() {database}, Directory.GetFiles(folder))
         End Using
@@ -55,7 +55,7 @@ Public Class BackupTests
             d.Answer("Open", bak)
             d.Answer("Yes")
             d.Answer("OK")
-            Click("Button2", d)
+            Click("Button2")
             Assert.Equal("earlier", File.ReadAllText(database))
             Assert.Equal("Restore Complete to File  : " & bak, d.Shown(2))
         End Using
@@ -68,7 +68,7 @@ Public Class BackupTests
             d.Answer("Open", bak)
             d.Answer("No")
             d.Answer("OK")
-            Click("Button2", d)
+            Click("Button2")
             Assert.Equal("first", File.ReadAllText(database))
             Assert.Equal("لقد تراجعت عن استرجاع قاعدة البيانات", d.Shown(2))
         End Using
