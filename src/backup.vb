@@ -7,7 +7,7 @@ Public Class backup
                 ' Called Backup Achieve
                 Dim cmd As New OleDbCommand
                 Dim Querystr_Backup As String
-                Querystr_Backup = "backup database Foaed.mdb to disk = @Path "
+                Querystr_Backup = "backup database Foaed to disk = ? "
                 cmd.Parameters.Clear()
                 cmd.Parameters.Add("@Path", OleDbType.VarChar).Value = Me.SaveFileDialog1.FileName
 
@@ -44,9 +44,9 @@ Public Class backup
                     ' Switching to master first moves the session off the database being restored.
                     ' replace overwrites the existing database, and stats = 10 reports progress
                     ' every ten percent.
-                    Querystr = "use master  restore database Foaed From disk = @Path  with File=1 , nounload , replace , stats = 10"
+                    Querystr = "use master  restore database Foaed From disk = ?  with File=1 , nounload , replace , stats = 10"
                     cmd.Parameters.Clear()
-                    cmd.Parameters.Add("@Path", SqlDbType.NVarChar).Value = Me.OpenFileDialog1.FileName
+                    cmd.Parameters.Add("@Path", OleDbType.VarWChar).Value = Me.OpenFileDialog1.FileName
 
                     open_conn()
                     cmd.Connection = con
@@ -63,8 +63,7 @@ Public Class backup
 
         Catch ex As Exception
 
-            ' Every failure shows this same in-use message, whatever the cause.
-            MessageBox.Show("لم يتم عملية استرجاع قاعدة البيانات لانها قيد الاستخدام حاول في وقت لاحق")
+            MessageBox.Show("لم يتم عملية استرجاع قاعدة البيانات لانها قيد الاستخدام حاول في وقت لاحق" & vbCrLf & ex.Message)
         Finally
             close_conn()
         End Try

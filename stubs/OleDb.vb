@@ -2,7 +2,7 @@
 ' only where the real ones can't run: Mono's OleDb throws and no SQL Server installs here.
 ' The server keeps each database as one file, <name>.mdb, in the folder that the connection's
 ' Data Source names ("." is the working directory), and runs the backup and restore statements
-' by copying those files.
+' by copying those files. As in OLE DB, parameters bind by position to ? markers.
 Imports System.IO
 Imports System.Text.RegularExpressions
 
@@ -10,6 +10,7 @@ Namespace Global.System.Data.OleDb
 
     Public Enum OleDbType
         VarChar = 200
+        VarWChar = 202
     End Enum
 
     Public Class OleDbConnection
@@ -41,19 +42,23 @@ Namespace Global.System.Data.OleDb
         Public ReadOnly Parameters As New OleDbParameterCollection
 
         ''' <summary>
-        ''' Runs "[use db] backup database X to disk = @p" or "restore database X from disk = @p ...";
-        ''' the database X (or X.mdb) is the file X.mdb.
+        ''' Runs "[use db] backup database X to disk = ?" or "restore database X from disk = ? ...";
+        ''' the database X is the file X.mdb.
         ''' </summary>
         Public Function ExecuteNonQuery() As Integer
             If Connection Is Nothing OrElse Connection.State <> ConnectionState.Open Then
                 Throw New InvalidOperationException("ExecuteNonQuery requires an open connection.")
             End If
-            Dim m As Match = Regex.Match(CommandText, "^\s*(use\s+\w+\s+)?(backup|restore)\s+database\s+(\w+)(\.mdb)?\s+(to|from)\s+disk\s*=\s*(@\w+)", RegexOptions.IgnoreCase)
+            Dim variable As Match = Regex.Match(CommandText, "@\w+")
+            If variable.Success Then
+                Throw New InvalidOperationException("Must declare the scalar variable " & variable.Value & ".")
+            End If
+            Dim m As Match = Regex.Match(CommandText, "^\s*(use\s+\w+\s+)?(backup|restore)\s+database\s+(\w+)\s+(to|from)\s+disk\s*=\s*\?", RegexOptions.IgnoreCase)
             If Not m.Success Then
                 Throw New NotSupportedException("This server runs no such statement: " & CommandText)
             End If
             Dim database As String = Path.Combine(Connection.Folder, m.Groups(3).Value & ".mdb")
-            Dim disk As String = CStr(Parameters(m.Groups(6).Value).Value)
+            Dim disk As String = CStr(Parameters(0).Value)
             If m.Groups(2).Value.ToLower() = "backup" Then
                 File.Copy(database, disk, True)
             Else
