@@ -69,22 +69,16 @@ Namespace Global.System.Data.OleDb
     End Class
 
     Public Class OleDbParameterCollection
-        Inherits Global.System.Collections.ObjectModel.KeyedCollection(Of String, OleDbParameter)
+        Inherits Global.System.Collections.ObjectModel.Collection(Of OleDbParameter)
 
         Public Overloads Function Add(ByVal parameterName As String, ByVal dbType As OleDbType) As OleDbParameter
             Dim parameter As New OleDbParameter
-            parameter.ParameterName = parameterName
             MyBase.Add(parameter)
             Return parameter
-        End Function
-
-        Protected Overrides Function GetKeyForItem(ByVal item As OleDbParameter) As String
-            Return item.ParameterName
         End Function
     End Class
 
     Public Class OleDbParameter
-        Public ParameterName As String
         Public Value As Object
     End Class
 
